@@ -99,6 +99,7 @@ Partial Class Bakhsh
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdBakhshDataGridViewTextBoxColumn, Me.NameDataGridViewTextBoxColumn, Me.CommentDataGridViewTextBoxColumn})

@@ -54,5 +54,6 @@ Public Class TypeSystem
             MessageBox.Show("اطلاعات با موفقیت حذف شد")
         End If
         Me.TypeTableAdapter.Fill(Me.DataSet1.Type)
+        con.Close()
     End Sub
 End Class

@@ -85,6 +85,7 @@ Partial Class reportBakhsh
         'DataGridView1
         '
         Me.DataGridView1.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdSystemDataGridViewTextBoxColumn, Me.TypeDataGridViewTextBoxColumn, Me.ModelDataGridViewTextBoxColumn, Me.CommentDataGridViewTextBoxColumn, Me.segment, Me.job})

@@ -43,6 +43,7 @@ Partial Class reportSegment
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdSegmentDataGridViewTextBoxColumn, Me.NameSegmentDataGridViewTextBoxColumn, Me.PriceDataGridViewTextBoxColumn, Me.NumberDataGridViewTextBoxColumn, Me.CompanyDataGridViewTextBoxColumn, Me.CommentDataGridViewTextBoxColumn})

@@ -158,6 +158,7 @@ Partial Class segment
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.idSegment, Me.NameSegmentDataGridViewTextBoxColumn, Me.PriceDataGridViewTextBoxColumn, Me.NumberDataGridViewTextBoxColumn, Me.CompanyDataGridViewTextBoxColumn})

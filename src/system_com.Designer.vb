@@ -181,6 +181,7 @@ Partial Class System_com
         'DataGridView1
         '
         Me.DataGridView1.AllowUserToOrderColumns = True
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdSystemDataGridViewTextBoxColumn, Me.NameDataGridViewTextBoxColumn, Me.Expr1DataGridViewTextBoxColumn, Me.ModelDataGridViewTextBoxColumn, Me.CommentDataGridViewTextBoxColumn})

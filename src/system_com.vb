@@ -80,6 +80,7 @@ Public Class System_com
                 MessageBox.Show("اطلاعات با موفقیت حذف شد")
 
             End If
+            con.Close()
             Me.DsSystem1.Clear()
             Me.DsSystem1.Clear()
 

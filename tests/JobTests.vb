@@ -1,0 +1,163 @@
+' One test a job of ../shared/JOBS.md (2 to 8), through the dialogs' own Load, clicks and
+' choices, reading the result back from the grid and from db1.
+Public Class JobTests
+
+    Private Const Added As String = "اطلاعات با موفقیت ثبت شد"
+    Private Const Deleted As String = "اطلاعات با موفقیت حذف شد"
+
+    Private Shared ReadOnly Systems As String() = {
+        "INSERT INTO Type (name) VALUES ('PC')", "INSERT INTO Type (name) VALUES ('Laptop')",
+        "INSERT INTO Bakhsh (name, comment) VALUES ('IT', 'floor 1')", "INSERT INTO Bakhsh (name, comment) VALUES ('HR', 'floor 2')",
+        "INSERT INTO System (idType, idBakhsh, model, comment) VALUES (1, 1, 'm1', 'c1')",
+        "INSERT INTO System (idType, idBakhsh, model, comment) VALUES (2, 2, 'm2', 'c2')",
+        "INSERT INTO Segment (nameSegment, price, number, company, comment) VALUES ('RAM', '10', 2, 'A', 'x')",
+        "INSERT INTO Segment (nameSegment, price, number, company, comment) VALUES ('CPU', '90', 1, 'B', 'y')"}
+
+    <Fact>
+    Public Sub TypeSystemListsAddsAndDeletesTypes()
+        FreshDb("INSERT INTO Type (name) VALUES ('PC')", "INSERT INTO Type (name) VALUES ('Laptop')")
+        Dim form As New computer.TypeSystem()
+        form.Show()
+        Assert.Equal({"1|PC", "2|Laptop"}, Rows(form.DataGridView1))
+
+        form.NameTextBox.Text = "Server"
+        Assert.Equal({Added}, Click(form, "btnInsert"))
+        Assert.Equal({"1|PC", "2|Laptop", "3|Server"}, Rows(form.DataGridView1))
+
+        SelectRow(form.DataGridView1, 0)
+        Assert.Equal({Deleted}, Click(form, "btnDelete"))
+        Assert.Equal({"2|Laptop", "3|Server"}, Rows(form.DataGridView1))
+        Assert.Equal({"2|Laptop", "3|Server"}, Query("SELECT idType, name FROM Type"))
+
+        Click(form, "btnCancel")
+        Assert.False(form.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub BakhshListsAddsAndDeletesDepartments()
+        FreshDb("INSERT INTO Bakhsh (name, comment) VALUES ('IT', 'floor 1')", "INSERT INTO Bakhsh (name, comment) VALUES ('HR', 'floor 2')")
+        Dim form As New computer.Bakhsh()
+        form.Show()
+        Assert.Equal({"1|IT|floor 1", "2|HR|floor 2"}, Rows(form.DataGridView1))
+
+        form.NameTextBox.Text = "Sales"
+        form.CommentTextBox.Text = "floor 3"
+        Assert.Equal({Added}, Click(form, "btnInsert"))
+        Assert.Equal({"1|IT|floor 1", "2|HR|floor 2", "3|Sales|floor 3"}, Rows(form.DataGridView1))
+
+        SelectRow(form.DataGridView1, 1)
+        Assert.Equal({Deleted}, Click(form, "btnDelete"))
+        Assert.Equal({"1|IT|floor 1", "3|Sales|floor 3"}, Rows(form.DataGridView1))
+        Assert.Equal({"1|IT|floor 1", "3|Sales|floor 3"}, Query("SELECT * FROM Bakhsh"))
+    End Sub
+
+    <Fact>
+    Public Sub SegmentListsAddsAndDeletesParts()
+        FreshDb(Systems)
+        Dim form As New computer.segment()
+        form.Show()
+        Assert.Equal({"1|RAM|10|2|A", "2|CPU|90|1|B"}, Rows(form.DataGridView1))
+
+        form.NameSegmentTextBox.Text = "Disk"
+        form.PriceTextBox.Text = "40"
+        form.NumberTextBox.Text = "3"
+        form.CompanyTextBox.Text = "C"
+        form.CommentTextBox.Text = "z"
+        Assert.Equal({Added}, Click(form, "btnInsert"))
+        Assert.Equal({"1|RAM|10|2|A", "2|CPU|90|1|B", "3|Disk|40|3|C"}, Rows(form.DataGridView1))
+        Assert.Equal({"3|Disk|40|3|C|z"}, Query("SELECT * FROM Segment WHERE idSegment = 3"))
+
+        SelectRow(form.DataGridView1, 0)
+        Assert.Equal({Deleted}, Click(form, "btnDelete"))
+        Assert.Equal({"2|CPU|90|1|B", "3|Disk|40|3|C"}, Rows(form.DataGridView1))
+        Assert.Equal({"2", "3"}, Query("SELECT idSegment FROM Segment"))
+    End Sub
+
+    <Fact>
+    Public Sub SystemComListsAddsAndDeletesSystems()
+        FreshDb(Systems)
+        Dim form As New computer.System_com()
+        form.Show()
+        Assert.Equal({"1|PC|IT|m1|c1", "2|Laptop|HR|m2|c2"}, Rows(form.DataGridView1))
+
+        form.cmbType.SelectedIndex = 1
+        form.cmbBakhsh.SelectedIndex = 0
+        form.ModelTextBox.Text = "m3"
+        form.CommentTextBox.Text = "c3"
+        Assert.Equal({Added}, Click(form, "btnInsert"))
+        Assert.Equal({"1|PC|IT|m1|c1", "2|Laptop|HR|m2|c2", "3|Laptop|IT|m3|c3"}, Rows(form.DataGridView1))
+        Assert.Equal({"3|2|1|m3|c3"}, Query("SELECT * FROM System WHERE idSystem = 3"))
+
+        SelectRow(form.DataGridView1, 1)
+        Assert.Equal({Deleted}, Click(form, "btnDelete"))
+        Assert.Equal({"1|PC|IT|m1|c1", "3|Laptop|IT|m3|c3"}, Rows(form.DataGridView1))
+        Assert.Equal({"1", "3"}, Query("SELECT idSystem FROM System"))
+    End Sub
+
+    <Fact>
+    Public Sub SegmentSystemLinksPartsToSystems()
+        FreshDb(Systems.Concat({"INSERT INTO System_Segment (idSystem, idSegment) VALUES (1, 1)"}).ToArray())
+        Dim form As New computer.Segment_system()
+        form.Show()
+        Assert.Equal({"1|1|RAM"}, Rows(form.DataGridView1))
+
+        form.cmbSystem.SelectedIndex = 1
+        Assert.Equal({"Laptop", "HR", "m2", "c2"}, {form.Label5.Text, form.Label2.Text, form.Label6.Text, form.Label8.Text})
+        form.cmbSegment.SelectedIndex = 1
+        Assert.Equal({Added}, Click(form, "btnInsert"))
+        Assert.Equal({"1|1|RAM", "2|2|CPU"}, Rows(form.DataGridView1))
+        Assert.Equal({"1|1|1", "2|2|2"}, Query("SELECT * FROM System_Segment"))
+
+        SelectRow(form.DataGridView1, 0)
+        Assert.Equal({Deleted}, Click(form, "btnDelete"))
+        Assert.Equal({"2|2|CPU"}, Rows(form.DataGridView1))
+        Assert.Equal({"2|2|2"}, Query("SELECT * FROM System_Segment"))
+    End Sub
+
+    <Fact>
+    Public Sub WorkListsAddsAndDeletesWorkDone()
+        FreshDb(Systems.Concat({"INSERT INTO Work (idSystem, Comment, hazine) VALUES (1, 'fan', '5')"}).ToArray())
+        Dim form As New computer.Work()
+        form.Show()
+        Assert.Equal({"1|1|5|fan"}, Rows(form.DataGridView1))
+
+        form.cmbSystem.SelectedIndex = 1
+        Assert.Equal({"Laptop", "HR", "m2", "c2"}, {form.Label5.Text, form.Label2.Text, form.Label6.Text, form.Label8.Text})
+        form.CommentTextBox.Text = "screen"
+        form.hazineTextBox.Text = "30"
+        Assert.Equal({Added}, Click(form, "btnInsert"))
+        Assert.Equal({"1|1|5|fan", "2|2|30|screen"}, Rows(form.DataGridView1))
+
+        SelectRow(form.DataGridView1, 0)
+        Assert.Equal({Deleted}, Click(form, "btnDelete"))
+        Assert.Equal({"2|2|30|screen"}, Rows(form.DataGridView1))
+        Assert.Equal({"2|2|screen|30"}, Query("SELECT * FROM Work"))
+    End Sub
+
+    <Fact>
+    Public Sub ReportListsADepartmentsSystemsWithTheirPartsAndWork()
+        FreshDb(Systems.Concat({
+            "INSERT INTO System_Segment (idSystem, idSegment) VALUES (2, 1)", "INSERT INTO System_Segment (idSystem, idSegment) VALUES (2, 2)",
+            "INSERT INTO Work (idSystem, Comment, hazine) VALUES (2, 'screen', '30')"}).ToArray())
+        Dim form As New computer.reportBakhsh()
+        form.Show()
+        Assert.Equal({"IT", "HR"}, form.cmbBakhsh.Items.Cast(Of Object)().Select(Function(item) form.cmbBakhsh.GetItemText(item)))
+        form.cmbBakhsh.SelectedIndex = 1
+        Assert.Equal({"2|Laptop|m2|c2|قطعات|کارهای انجام شده"}, Rows(form.DataGridView1))
+
+        Dim dialogs As New List(Of Form)
+        ClickCell(form, dialogs, 0, 4)
+        ClickCell(form, dialogs, 0, 5)
+        Dim parts As computer.reportSegment = CType(dialogs(0), computer.reportSegment)
+        Dim work As computer.reportWork = CType(dialogs(1), computer.reportWork)
+        Assert.Equal({"1|RAM|10|2|A|x", "2|CPU|90|1|B|y"}, Rows(parts.DataGridView1))
+        Assert.Equal({"1|30|screen"}, Rows(work.DataGridView1))
+    End Sub
+
+    ' Clicks the grid's cell as a user does: it becomes current, then its content is clicked.
+    Friend Shared Sub ClickCell(ByVal form As computer.reportBakhsh, ByVal dialogs As List(Of Form), ByVal row As Integer, ByVal column As Integer)
+        form.DataGridView1.CurrentCell = form.DataGridView1.Rows(row).Cells(column)
+        Dim onClick = GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Answering(Sub() onClick.Invoke(form.DataGridView1, {New DataGridViewCellEventArgs(column, row)}), dialogs)
+    End Sub
+End Class
