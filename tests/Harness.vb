@@ -39,6 +39,13 @@ Friend Module Harness
         grid.Rows(index).Selected = True
     End Sub
 
+    ' Clicks the grid's cell as a user does: it becomes current, then its content is clicked.
+    Public Sub ClickCell(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As Integer, ByVal dialogs As List(Of Form))
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        Dim onClick = GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Answering(Sub() onClick.Invoke(grid, {New DataGridViewCellEventArgs(column, row)}), dialogs)
+    End Sub
+
     ' Clicks the named button and returns the texts of the message boxes that it showed.
     Public Function Click(ByVal form As Form, ByVal name As String) As List(Of String)
         Dim button As Button = CType(form.Controls.Find(name, True)(0), Button)

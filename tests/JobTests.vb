@@ -135,29 +135,33 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub ReportListsADepartmentsSystemsWithTheirPartsAndWork()
-        FreshDb(Systems.Concat({
-            "INSERT INTO System_Segment (idSystem, idSegment) VALUES (2, 1)", "INSERT INTO System_Segment (idSystem, idSegment) VALUES (2, 2)",
-            "INSERT INTO Work (idSystem, Comment, hazine) VALUES (2, 'screen', '30')"}).ToArray())
+    Public Sub ReportListsTheChosenDepartmentsSystemsWithTheirPartsAndWork()
+        FreshDb("INSERT INTO Type (name) VALUES ('PC')",
+                "INSERT INTO Bakhsh (name, comment) VALUES ('IT', '')", "INSERT INTO Bakhsh (name, comment) VALUES ('HR', '')",
+                "INSERT INTO System (idType, idBakhsh, model, comment) VALUES (1, 1, 'm1', 'c1')",
+                "INSERT INTO System (idType, idBakhsh, model, comment) VALUES (1, 2, 'm2', 'c2')",
+                "INSERT INTO System (idType, idBakhsh, model, comment) VALUES (1, 1, 'm3', 'c3')",
+                "INSERT INTO Segment (nameSegment, price, number, company, comment) VALUES ('RAM', '10', 2, 'A', 'x')",
+                "INSERT INTO Segment (nameSegment, price, number, company, comment) VALUES ('CPU', '90', 1, 'B', 'y')",
+                "INSERT INTO System_Segment (idSystem, idSegment) VALUES (1, 1)", "INSERT INTO System_Segment (idSystem, idSegment) VALUES (3, 2)",
+                "INSERT INTO Work (idSystem, Comment, hazine) VALUES (1, 'fan', '5')", "INSERT INTO Work (idSystem, Comment, hazine) VALUES (3, 'disk', '40')")
         Dim form As New computer.reportBakhsh()
         form.Show()
         Assert.Equal({"IT", "HR"}, form.cmbBakhsh.Items.Cast(Of Object)().Select(Function(item) form.cmbBakhsh.GetItemText(item)))
+        Assert.Equal({"1|PC|m1|c1|قطعات|کارهای انجام شده", "3|PC|m3|c3|قطعات|کارهای انجام شده"}, Rows(form.DataGridView1))
         form.cmbBakhsh.SelectedIndex = 1
-        Assert.Equal({"2|Laptop|m2|c2|قطعات|کارهای انجام شده"}, Rows(form.DataGridView1))
+        Assert.Equal({"2|PC|m2|c2|قطعات|کارهای انجام شده"}, Rows(form.DataGridView1))
+        form.cmbBakhsh.SelectedIndex = 0
 
+        ' Each system's buttons show only its own parts and work, the second time too.
         Dim dialogs As New List(Of Form)
-        ClickCell(form, dialogs, 0, 4)
-        ClickCell(form, dialogs, 0, 5)
-        Dim parts As computer.reportSegment = CType(dialogs(0), computer.reportSegment)
-        Dim work As computer.reportWork = CType(dialogs(1), computer.reportWork)
-        Assert.Equal({"1|RAM|10|2|A|x", "2|CPU|90|1|B|y"}, Rows(parts.DataGridView1))
-        Assert.Equal({"1|30|screen"}, Rows(work.DataGridView1))
-    End Sub
-
-    ' Clicks the grid's cell as a user does: it becomes current, then its content is clicked.
-    Friend Shared Sub ClickCell(ByVal form As computer.reportBakhsh, ByVal dialogs As List(Of Form), ByVal row As Integer, ByVal column As Integer)
-        form.DataGridView1.CurrentCell = form.DataGridView1.Rows(row).Cells(column)
-        Dim onClick = GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Answering(Sub() onClick.Invoke(form.DataGridView1, {New DataGridViewCellEventArgs(column, row)}), dialogs)
+        For Each row As Integer In {0, 1}
+            ClickCell(form.DataGridView1, row, 4, dialogs)
+            Dim parts As computer.reportSegment = CType(dialogs.Last(), computer.reportSegment)
+            Assert.Equal({If(row = 0, "1|RAM|10|2|A|x", "2|CPU|90|1|B|y")}, Rows(parts.DataGridView1))
+            ClickCell(form.DataGridView1, row, 5, dialogs)
+            Dim work As computer.reportWork = CType(dialogs.Last(), computer.reportWork)
+            Assert.Equal({If(row = 0, "1|5|fan", "2|40|disk")}, Rows(work.DataGridView1))
+        Next
     End Sub
 End Class
