@@ -59,7 +59,7 @@ Public Class Bakhsh
             com.Parameters.Clear()
             ' Cell 0 is idBakhsh because the designer adds that column first; reordering the grid
             ' columns would change what gets deleted.
-            com.Parameters.AddWithValue("@idBakhsh", DataGridView1.CurrentRow.Cells(0).Value)
+            com.Parameters.AddWithValue("@idBakhsh", DataGridView1.SelectedRows(0).Cells(0).Value)
             i = com.ExecuteNonQuery()
 
             If i > 0 Then

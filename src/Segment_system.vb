@@ -10,6 +10,9 @@ Public Class Segment_system
         Me.SegmentTableAdapter.Fill(Me.DataSet1.Segment)
         Me.OleDbDataAdapter1.Fill(Me.DsSystem1)
         Me.OleDbDataAdapterss.Fill(Me.DsSS1)
+        ' Under Mono a combo that gets its rows after binding shows the first one unselected.
+        cmbSystem.SelectedIndex = BakhshBindingSource.Position
+        cmbSegment.SelectedIndex = SegmentBindingSource.Position
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSystem.SelectedIndexChanged
@@ -57,7 +60,7 @@ Public Class Segment_system
         com.Parameters.Clear()
         ' Cells(0) is the idSys_Segment column, so moving that grid column changes which key is
         ' sent.
-        com.Parameters.AddWithValue("?", DataGridView1.CurrentRow.Cells(0).Value)
+        com.Parameters.AddWithValue("?", DataGridView1.SelectedRows(0).Cells(0).Value)
         Dim FlagExecute As Integer
         FlagExecute = com.ExecuteNonQuery
         If FlagExecute > 0 Then

@@ -48,7 +48,7 @@ Public Class TypeSystem
         com.CommandText = "DELETE FROM Type" & vbNewLine & "WHERE (idType = ?)"
         com.Parameters.Clear()
         ' Cells(0) is the idType column, first in the grid, so its value keys the delete.
-        com.Parameters.AddWithValue("?", Me.DataGridView1.CurrentRow.Cells(0).Value)
+        com.Parameters.AddWithValue("?", Me.DataGridView1.SelectedRows(0).Cells(0).Value)
         n = com.ExecuteNonQuery
         If n > 0 Then
             MessageBox.Show("اطلاعات با موفقیت حذف شد")

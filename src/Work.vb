@@ -7,6 +7,8 @@ Public Class Work
 
         Me.WorkTableAdapter.Fill(Me.DataSet1.Work)
         Me.OleDbDataAdapter1.Fill(DsSystem1)
+        ' Under Mono a combo that gets its rows after binding shows the first one unselected.
+        cmbSystem.SelectedIndex = BakhshBindingSource.Position
 
     End Sub
 
@@ -53,7 +55,7 @@ Public Class Work
              "WHERE (idWork = ?)"
             com.Parameters.Clear()
             ' Column 0 of the grid is bound to idWork.
-            com.Parameters.AddWithValue("@idWork", DataGridView1.CurrentRow.Cells(0).Value)
+            com.Parameters.AddWithValue("@idWork", DataGridView1.SelectedRows(0).Cells(0).Value)
             Dim del As Integer = com.ExecuteNonQuery()
             If del > 0 Then
                 MessageBox.Show("اطلاعات با موفقیت حذف شد")

@@ -72,7 +72,7 @@ Public Class segment
         com.Parameters.Clear()
         ' Cells(0) is the idSegment column, first in the grid's column list, so reordering columns
         ' changes the key sent.
-        com.Parameters.AddWithValue("?", DataGridView1.CurrentRow.Cells(0).Value)
+        com.Parameters.AddWithValue("?", DataGridView1.SelectedRows(0).Cells(0).Value)
         Dim u As Integer = com.ExecuteNonQuery
         con.Close()
 

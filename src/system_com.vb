@@ -9,6 +9,9 @@ Public Class System_com
         Me.BakhshTableAdapter.Fill(Me.DataSet1.Bakhsh)
         Me.TypeTableAdapter.Fill(Me.DataSet1.Type)
         Me.OleDbDataAdapter1.Fill(Me.DsSystem1)
+        ' Under Mono a combo that gets its rows after binding shows the first one unselected.
+        cmbType.SelectedIndex = TypeBindingSource.Position
+        cmbBakhsh.SelectedIndex = BakhshBindingSource.Position
 
     End Sub
 
@@ -70,7 +73,7 @@ Public Class System_com
             com.Parameters.Clear()
             ' Cells(0) is the idSystem column by index, so reordering columns on screen does not
             ' change it.
-            com.Parameters.AddWithValue("?", DataGridView1.CurrentRow.Cells(0).Value)
+            com.Parameters.AddWithValue("?", DataGridView1.SelectedRows(0).Cells(0).Value)
 
 
             Dim affected As Integer = com.ExecuteNonQuery()

@@ -34,8 +34,9 @@ Friend Module Harness
         Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(row) String.Join("|", row.Cells.Cast(Of DataGridViewCell)().Select(Function(cell) cell.Value))).ToList()
     End Function
 
+    ' Selects the row as a click on its header does under Mono: the current row stays where it was.
     Public Sub SelectRow(ByVal grid As DataGridView, ByVal index As Integer)
-        grid.CurrentCell = grid.Rows(index).Cells(0)
+        grid.ClearSelection()
         grid.Rows(index).Selected = True
     End Sub
 

@@ -24,10 +24,10 @@ Public Class JobTests
         Assert.Equal({Added}, Click(form, "btnInsert"))
         Assert.Equal({"1|PC", "2|Laptop", "3|Server"}, Rows(form.DataGridView1))
 
-        SelectRow(form.DataGridView1, 0)
+        SelectRow(form.DataGridView1, 1)
         Assert.Equal({Deleted}, Click(form, "btnDelete"))
-        Assert.Equal({"2|Laptop", "3|Server"}, Rows(form.DataGridView1))
-        Assert.Equal({"2|Laptop", "3|Server"}, Query("SELECT idType, name FROM Type"))
+        Assert.Equal({"1|PC", "3|Server"}, Rows(form.DataGridView1))
+        Assert.Equal({"1|PC", "3|Server"}, Query("SELECT idType, name FROM Type"))
 
         Click(form, "btnCancel")
         Assert.False(form.Visible)
@@ -67,10 +67,10 @@ Public Class JobTests
         Assert.Equal({"1|RAM|10|2|A", "2|CPU|90|1|B", "3|Disk|40|3|C"}, Rows(form.DataGridView1))
         Assert.Equal({"3|Disk|40|3|C|z"}, Query("SELECT * FROM Segment WHERE idSegment = 3"))
 
-        SelectRow(form.DataGridView1, 0)
+        SelectRow(form.DataGridView1, 1)
         Assert.Equal({Deleted}, Click(form, "btnDelete"))
-        Assert.Equal({"2|CPU|90|1|B", "3|Disk|40|3|C"}, Rows(form.DataGridView1))
-        Assert.Equal({"2", "3"}, Query("SELECT idSegment FROM Segment"))
+        Assert.Equal({"1|RAM|10|2|A", "3|Disk|40|3|C"}, Rows(form.DataGridView1))
+        Assert.Equal({"1", "3"}, Query("SELECT idSegment FROM Segment"))
     End Sub
 
     <Fact>
@@ -80,18 +80,22 @@ Public Class JobTests
         form.Show()
         Assert.Equal({"1|PC|IT|m1|c1", "2|Laptop|HR|m2|c2"}, Rows(form.DataGridView1))
 
-        form.cmbType.SelectedIndex = 1
-        form.cmbBakhsh.SelectedIndex = 0
+        ' First with the items that the combos show after Load, then with those picked.
         form.ModelTextBox.Text = "m3"
         form.CommentTextBox.Text = "c3"
         Assert.Equal({Added}, Click(form, "btnInsert"))
-        Assert.Equal({"1|PC|IT|m1|c1", "2|Laptop|HR|m2|c2", "3|Laptop|IT|m3|c3"}, Rows(form.DataGridView1))
-        Assert.Equal({"3|2|1|m3|c3"}, Query("SELECT * FROM System WHERE idSystem = 3"))
+        form.cmbType.SelectedIndex = 1
+        form.cmbBakhsh.SelectedIndex = 0
+        form.ModelTextBox.Text = "m4"
+        form.CommentTextBox.Text = "c4"
+        Assert.Equal({Added}, Click(form, "btnInsert"))
+        Assert.Equal({"1|PC|IT|m1|c1", "2|Laptop|HR|m2|c2", "3|PC|IT|m3|c3", "4|Laptop|IT|m4|c4"}, Rows(form.DataGridView1))
+        Assert.Equal({"3|1|1|m3|c3", "4|2|1|m4|c4"}, Query("SELECT * FROM System WHERE idSystem > 2"))
 
         SelectRow(form.DataGridView1, 1)
         Assert.Equal({Deleted}, Click(form, "btnDelete"))
-        Assert.Equal({"1|PC|IT|m1|c1", "3|Laptop|IT|m3|c3"}, Rows(form.DataGridView1))
-        Assert.Equal({"1", "3"}, Query("SELECT idSystem FROM System"))
+        Assert.Equal({"1|PC|IT|m1|c1", "3|PC|IT|m3|c3", "4|Laptop|IT|m4|c4"}, Rows(form.DataGridView1))
+        Assert.Equal({"1", "3", "4"}, Query("SELECT idSystem FROM System"))
     End Sub
 
     <Fact>
@@ -101,17 +105,18 @@ Public Class JobTests
         form.Show()
         Assert.Equal({"1|1|RAM"}, Rows(form.DataGridView1))
 
+        Assert.Equal({Added}, Click(form, "btnInsert"))
         form.cmbSystem.SelectedIndex = 1
         Assert.Equal({"Laptop", "HR", "m2", "c2"}, {form.Label5.Text, form.Label2.Text, form.Label6.Text, form.Label8.Text})
         form.cmbSegment.SelectedIndex = 1
         Assert.Equal({Added}, Click(form, "btnInsert"))
-        Assert.Equal({"1|1|RAM", "2|2|CPU"}, Rows(form.DataGridView1))
-        Assert.Equal({"1|1|1", "2|2|2"}, Query("SELECT * FROM System_Segment"))
+        Assert.Equal({"1|1|RAM", "2|1|RAM", "3|2|CPU"}, Rows(form.DataGridView1))
+        Assert.Equal({"1|1|1", "2|1|1", "3|2|2"}, Query("SELECT * FROM System_Segment"))
 
-        SelectRow(form.DataGridView1, 0)
+        SelectRow(form.DataGridView1, 2)
         Assert.Equal({Deleted}, Click(form, "btnDelete"))
-        Assert.Equal({"2|2|CPU"}, Rows(form.DataGridView1))
-        Assert.Equal({"2|2|2"}, Query("SELECT * FROM System_Segment"))
+        Assert.Equal({"1|1|RAM", "2|1|RAM"}, Rows(form.DataGridView1))
+        Assert.Equal({"1|1|1", "2|1|1"}, Query("SELECT * FROM System_Segment"))
     End Sub
 
     <Fact>
@@ -121,17 +126,20 @@ Public Class JobTests
         form.Show()
         Assert.Equal({"1|1|5|fan"}, Rows(form.DataGridView1))
 
+        form.CommentTextBox.Text = "cable"
+        form.hazineTextBox.Text = "2"
+        Assert.Equal({Added}, Click(form, "btnInsert"))
         form.cmbSystem.SelectedIndex = 1
         Assert.Equal({"Laptop", "HR", "m2", "c2"}, {form.Label5.Text, form.Label2.Text, form.Label6.Text, form.Label8.Text})
         form.CommentTextBox.Text = "screen"
         form.hazineTextBox.Text = "30"
         Assert.Equal({Added}, Click(form, "btnInsert"))
-        Assert.Equal({"1|1|5|fan", "2|2|30|screen"}, Rows(form.DataGridView1))
+        Assert.Equal({"1|1|5|fan", "2|1|2|cable", "3|2|30|screen"}, Rows(form.DataGridView1))
 
-        SelectRow(form.DataGridView1, 0)
+        SelectRow(form.DataGridView1, 1)
         Assert.Equal({Deleted}, Click(form, "btnDelete"))
-        Assert.Equal({"2|2|30|screen"}, Rows(form.DataGridView1))
-        Assert.Equal({"2|2|screen|30"}, Query("SELECT * FROM Work"))
+        Assert.Equal({"1|1|5|fan", "3|2|30|screen"}, Rows(form.DataGridView1))
+        Assert.Equal({"1|1|fan|5", "3|2|screen|30"}, Query("SELECT * FROM Work"))
     End Sub
 
     <Fact>
