@@ -22,6 +22,7 @@ Public Class Bakhsh
 
             Dim i As Integer
 
+            con.Close()
             con.Open()
             com.Connection = con
             com.CommandText = "INSERT INTO Bakhsh   (name, comment)" & _

@@ -24,6 +24,11 @@ Public Class Segment_system
     End Sub
 
     Private Sub btnInsert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsert.Click
+        If cmbSystem.SelectedValue Is Nothing Or cmbSegment.SelectedValue Is Nothing Then
+            MessageBox.Show("اطلاعات کامل نيست")
+            Exit Sub
+        End If
+        con.Close()
         con.Open()
         com.Connection = con
 

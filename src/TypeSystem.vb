@@ -17,6 +17,7 @@ Public Class TypeSystem
             Exit Sub
         End If
         Dim n As Integer
+        con.Close()
         con.Open()
         com.Connection = con
         com.CommandText = "INSERT INTO Type (name)" & vbNewLine & _

@@ -17,11 +17,12 @@ Public Class Work
     End Sub
 
     Private Sub btnInsert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsert.Click
-        If CommentTextBox.Text = "" Or hazineTextBox.Text = "" Then
+        If CommentTextBox.Text = "" Or hazineTextBox.Text = "" Or cmbSystem.SelectedValue Is Nothing Then
             MessageBox.Show("اطلاعات کامل نيست")
             Exit Sub
         End If
         Dim edit As Integer
+        con.Close()
         con.Open()
         com.Connection = con
         ' OleDb binds the ? placeholders by position, not by name, so these parameters must stay

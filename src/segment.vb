@@ -20,6 +20,7 @@ Public Class segment
             Exit Sub
         End If
 
+        con.Close()
         con.Open()
         com.Connection = con
         ' OleDb parameters are positional, so the five values below must be added in this column

@@ -22,11 +22,12 @@ Public Class System_com
     End Sub
 
     Private Sub btnInsert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsert.Click
-        If ModelTextBox.Text = "" Or CommentTextBox.Text = "" Then
+        If ModelTextBox.Text = "" Or CommentTextBox.Text = "" Or cmbType.SelectedValue Is Nothing Or cmbBakhsh.SelectedValue Is Nothing Then
 
 
             MessageBox.Show("اطلاعات کامل نيست")
         Else
+            con.Close()
             con.Open()
             com.Connection = con
             com.CommandText = "INSERT INTO System  (idType, idBakhsh, model, comment)" & ControlChars.CrLf & _

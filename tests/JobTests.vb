@@ -60,9 +60,12 @@ Public Class JobTests
 
         form.NameSegmentTextBox.Text = "Disk"
         form.PriceTextBox.Text = "40"
-        form.NumberTextBox.Text = "3"
+        form.NumberTextBox.Text = "three"
         form.CompanyTextBox.Text = "C"
         form.CommentTextBox.Text = "z"
+        ' db1 refuses a number that is not whole; the add after it still opens the connection.
+        Assert.Throws(Of Mono.Data.Sqlite.SqliteException)(Sub() Click(form, "btnInsert"))
+        form.NumberTextBox.Text = "3"
         Assert.Equal({Added}, Click(form, "btnInsert"))
         Assert.Equal({"1|RAM|10|2|A", "2|CPU|90|1|B", "3|Disk|40|3|C"}, Rows(form.DataGridView1))
         Assert.Equal({"3|Disk|40|3|C|z"}, Query("SELECT * FROM Segment WHERE idSegment = 3"))

@@ -10,6 +10,22 @@ Public Class RuleTests
         Assert.Equal({"اطلاعات کامل نيست"}, Click(form, "btnInsert"))
         Assert.Equal({"1|IT|floor 1"}, Rows(form.DataGridView1))
         Assert.Equal({"1|IT|floor 1"}, Query("SELECT * FROM Bakhsh"))
+
+        ' An empty list leaves its combo empty: no type, no system, no part.
+        Dim systems As New computer.System_com()
+        systems.Show()
+        systems.ModelTextBox.Text = "m1"
+        systems.CommentTextBox.Text = "c1"
+        Assert.Equal({"اطلاعات کامل نيست"}, Click(systems, "btnInsert"))
+        Dim work As New computer.Work()
+        work.Show()
+        work.CommentTextBox.Text = "fan"
+        work.hazineTextBox.Text = "5"
+        Assert.Equal({"اطلاعات کامل نيست"}, Click(work, "btnInsert"))
+        Dim parts As New computer.Segment_system()
+        parts.Show()
+        Assert.Equal({"اطلاعات کامل نيست"}, Click(parts, "btnInsert"))
+        Assert.Equal({"0|0|0"}, Query("SELECT (SELECT COUNT(*) FROM System), (SELECT COUNT(*) FROM Work), (SELECT COUNT(*) FROM System_Segment)"))
     End Sub
 
     <Fact>
