@@ -9,7 +9,7 @@ Public Class reportBakhsh
         ' match.
         If DataGridView1.CurrentCell.Value.ToString = "قطعات" Then
             ' Cells(0) must stay the idSystem column.
-            reportSegment.idsegment = DataGridView1.CurrentRow.Cells(0).Value.ToString
+            reportSegment.idsystem = DataGridView1.CurrentRow.Cells(0).Value.ToString
             reportSegment.ShowDialog()
         ElseIf DataGridView1.CurrentCell.Value.ToString = "کارهای انجام شده" Then
             reportWork.idsystem = DataGridView1.CurrentRow.Cells(0).Value.ToString
