@@ -15,7 +15,7 @@ Public Class Segment_system
         cmbSegment.SelectedIndex = SegmentBindingSource.Position
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSystem.SelectedIndexChanged
+    Private Sub cmbSystem_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSystem.SelectedIndexChanged
 
     End Sub
 
