@@ -1,4 +1,3 @@
-Imports System.Data.OleDb.OleDbException
 Imports System.Data.OleDb
 Public Class segment
     Dim con As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\db1.mdb;Persist Security Info=True")
