@@ -86,7 +86,6 @@ Public Class System_com
             End If
             con.Close()
             Me.DsSystem1.Clear()
-            Me.DsSystem1.Clear()
 
             Me.OleDbDataAdapter1.Fill(Me.DsSystem1)
         End If
