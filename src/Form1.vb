@@ -1,4 +1,5 @@
 Public Class Form1
+    ' The "سیستم" menu itself has no handler; only its three sub-items open dialogs.
 
     Private Sub ثبتقطعاتToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ثبتقطعاتToolStripMenuItem.Click
         ' ShowDialog blocks this window until the dialog closes. Each handler reuses the form's
@@ -23,9 +24,6 @@ Public Class Form1
         Segment_system.ShowDialog()
     End Sub
 
-    ''' <summary>
-    ''' The "سیستم" menu itself has no handler; only its three sub-items open dialogs.
-    ''' </summary>
     Private Sub کارهایانجامشدهToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles کارهایانجامشدهToolStripMenuItem.Click
         Work.ShowDialog()
 
